@@ -17,4 +17,18 @@ Friend Module AdapterCalls
         End Try
     End Function
 
+    ' A client row added to the table: key (1, clave), the NOT NULL columns set, the rest NULL.
+    Public Function NewClient(table As iMoneyDataSet.tClienteDataTable, clave As String) As iMoneyDataSet.tClienteRow
+        Dim row = CType(table.NewRow(), iMoneyDataSet.tClienteRow)
+        row.NumEmp = 1
+        row.ClaveCliente = clave
+        row.Nombre = "Cliente " & clave
+        row.ClaveSector = "S"
+        For Each column In {"IncEnEdoCta", "Extranjero", "PersonaMoral", "Fideicomiso", "Eliminado"}
+            row(column) = False
+        Next
+        table.Rows.Add(row)
+        Return row
+    End Function
+
 End Module

@@ -1,21 +1,4 @@
-Imports CuestionarioRENVODEX.iMoneyDataSetTableAdapters
-
 Public Class SaveTests
-
-    Private Shared Function NewClient(table As iMoneyDataSet.tClienteDataTable, clave As String) As iMoneyDataSet.tClienteRow
-        Dim row = CType(table.NewRow(), iMoneyDataSet.tClienteRow)
-        row.NumEmp = 1
-        row.ClaveCliente = clave
-        row.Nombre = "Cliente " & clave
-        row.ClaveSector = "COM"
-        row.FechaAlta = New Date(2021, 3, 15)
-        row("ObjetoSocial") = "Compraventa"
-        For Each column In {"IncEnEdoCta", "Extranjero", "PersonaMoral", "Fideicomiso", "Eliminado"}
-            row(column) = False
-        Next
-        table.Rows.Add(row)
-        Return row
-    End Function
 
     Private Shared Function ReadClients() As iMoneyDataSet.tClienteDataTable
         Dim table As New iMoneyDataSet.tClienteDataTable()
@@ -28,6 +11,8 @@ Public Class SaveTests
         Using database As New TestDatabase()
             Dim adapter As New tClienteTableAdapter()
             Dim written = NewClient(New iMoneyDataSet.tClienteDataTable(), "C100")
+            written.FechaAlta = New Date(2021, 3, 15)
+            written("ObjetoSocial") = "Compraventa"
             Assert.Equal(1, CallWithRow(adapter, "Insert", written))
 
             Dim table = ReadClients()

@@ -1,23 +1,8 @@
-Imports CuestionarioRENVODEX.iMoneyDataSetTableAdapters
-
 Public Class TableAdapterManagerTests
 
     Private Const TwoClients As String = "
 INSERT INTO tCliente (NumEmp, ClaveCliente, Nombre, ClaveSector, IncEnEdoCta, Extranjero, PersonaMoral, Fideicomiso, Eliminado) VALUES
 (1, 'C1', 'Uno', 'S', 0, 0, 0, 0, 0), (1, 'C2', 'Dos', 'S', 0, 0, 0, 0, 0);"
-
-    Private Shared Function AddClient(data As iMoneyDataSet, clave As String) As iMoneyDataSet.tClienteRow
-        Dim row = CType(data.tCliente.NewRow(), iMoneyDataSet.tClienteRow)
-        row.NumEmp = 1
-        row.ClaveCliente = clave
-        row.Nombre = "Cliente " & clave
-        row.ClaveSector = "S"
-        For Each column In {"IncEnEdoCta", "Extranjero", "PersonaMoral", "Fideicomiso", "Eliminado"}
-            row(column) = False
-        Next
-        data.tCliente.Rows.Add(row)
-        Return row
-    End Function
 
     Private Shared Function Loaded(ByRef manager As TableAdapterManager) As iMoneyDataSet
         Dim data As New iMoneyDataSet()
@@ -25,6 +10,10 @@ INSERT INTO tCliente (NumEmp, ClaveCliente, Nombre, ClaveSector, IncEnEdoCta, Ex
         adapter.Fill(data.tCliente)
         manager = New TableAdapterManager() With {.tClienteTableAdapter = adapter}
         Return data
+    End Function
+
+    Private Shared Function Stored(database As TestDatabase) As Object
+        Return database.Scalar("SELECT group_concat(ClaveCliente || ' ' || Nombre, '|') FROM (SELECT * FROM tCliente ORDER BY ClaveCliente)")
     End Function
 
     Private Shared Function Row(data As iMoneyDataSet, clave As String) As iMoneyDataSet.tClienteRow
@@ -36,13 +25,13 @@ INSERT INTO tCliente (NumEmp, ClaveCliente, Nombre, ClaveSector, IncEnEdoCta, Ex
         Using database As New TestDatabase(TwoClients)
             Dim manager As TableAdapterManager = Nothing
             Dim data = Loaded(manager)
-            AddClient(data, "C3")
+            NewClient(data.tCliente, "C3")
             Row(data, "C1").Nombre = "Uno cambiado"
             Row(data, "C2").Delete()
 
             Assert.Equal(3, manager.UpdateAll(data))
             Assert.False(data.HasChanges())
-            Assert.Equal("C1 Uno cambiado|C3 Cliente C3", database.Scalar("SELECT group_concat(ClaveCliente || ' ' || Nombre, '|') FROM (SELECT * FROM tCliente ORDER BY ClaveCliente)"))
+            Assert.Equal("C1 Uno cambiado|C3 Cliente C3", Stored(database))
         End Using
     End Sub
 
@@ -52,12 +41,12 @@ INSERT INTO tCliente (NumEmp, ClaveCliente, Nombre, ClaveSector, IncEnEdoCta, Ex
             Dim manager As TableAdapterManager = Nothing
             Dim data = Loaded(manager)
             database.Execute("INSERT INTO tCliente (NumEmp, ClaveCliente, Nombre, ClaveSector, IncEnEdoCta, Extranjero, PersonaMoral, Fideicomiso, Eliminado) VALUES (1, 'C9', 'Nueve', 'S', 0, 0, 0, 0, 0)")
-            AddClient(data, "C8")
-            AddClient(data, "C9")
+            NewClient(data.tCliente, "C8")
+            NewClient(data.tCliente, "C9")
             Row(data, "C1").Nombre = "Uno cambiado"
 
             Assert.ThrowsAny(Of Exception)(Sub() manager.UpdateAll(data))
-            Assert.Equal("C1 Uno|C2 Dos|C9 Nueve", database.Scalar("SELECT group_concat(ClaveCliente || ' ' || Nombre, '|') FROM (SELECT * FROM tCliente ORDER BY ClaveCliente)"))
+            Assert.Equal("C1 Uno|C2 Dos|C9 Nueve", Stored(database))
             Assert.Equal(DataRowState.Added, Row(data, "C8").RowState)
             Assert.Equal(DataRowState.Added, Row(data, "C9").RowState)
             Assert.Equal(DataRowState.Modified, Row(data, "C1").RowState)
@@ -78,12 +67,12 @@ INSERT INTO tCliente (NumEmp, ClaveCliente, Nombre, ClaveSector, IncEnEdoCta, Ex
             Dim manager As TableAdapterManager = Nothing
             Dim data = Loaded(manager)
             Row(data, "C1").ClaveCliente = "C5"
-            AddClient(data, "C1")
+            NewClient(data.tCliente, "C1")
 
             Assert.ThrowsAny(Of Exception)(Sub() manager.UpdateAll(data))
             manager.UpdateOrder = TableAdapterManager.UpdateOrderOption.UpdateInsertDelete
             Assert.Equal(2, manager.UpdateAll(data))
-            Assert.Equal("C1 Cliente C1|C2 Dos|C5 Uno", database.Scalar("SELECT group_concat(ClaveCliente || ' ' || Nombre, '|') FROM (SELECT * FROM tCliente ORDER BY ClaveCliente)"))
+            Assert.Equal("C1 Cliente C1|C2 Dos|C5 Uno", Stored(database))
         End Using
     End Sub
 
@@ -95,7 +84,7 @@ INSERT INTO tCliente (NumEmp, ClaveCliente, Nombre, ClaveSector, IncEnEdoCta, Ex
             Assert.Equal(0, manager.UpdateAll(data))
             Assert.Throws(Of ArgumentNullException)(Function() manager.UpdateAll(Nothing))
 
-            AddClient(data, "C3")
+            NewClient(data.tCliente, "C3")
             Dim other As New tCiudadTableAdapter()
             other.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\otra.mdb"
             manager.tCiudadTableAdapter = other
