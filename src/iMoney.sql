@@ -56,7 +56,7 @@ CREATE TABLE tCliente (
     Fideicomiso BIT NOT NULL,
     FecVencId DATETIME,
     FecActExp DATETIME,
-    ObjetoSocial MEMO,
+    ObjetoSocial TEXT,
     CapitalSocial INT,
     Eliminado BIT NOT NULL,
     PRIMARY KEY (NumEmp, ClaveCliente)
@@ -135,7 +135,7 @@ CREATE TABLE tStrucFact (
     sCFDI_UUID TEXT,
     bCFDI_Exito BIT,
     sCFDI_Error TEXT,
-    sCFDI_Msj MEMO,
+    sCFDI_Msj TEXT,
     sMoney_Tipo TEXT,
     dtMoney_Fecha DATETIME,
     dtMoney_Time DATETIME,

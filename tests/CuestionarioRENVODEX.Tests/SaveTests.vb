@@ -26,12 +26,14 @@ Public Class SaveTests
             row.ClaveRiesgo = "A"
             row.PersonaMoral = True
             row.FechaAlta = New Date(2022, 2, 2)
+            row("ObjetoSocial") = "0100"
             Assert.Equal(1, CallWithRow(adapter, "Update", row))
             Dim changed = CType(ReadClients().Rows(0), iMoneyDataSet.tClienteRow)
             Assert.Equal("Cambiado", changed.Nombre)
             Assert.Equal("A", changed.ClaveRiesgo)
             Assert.True(changed.PersonaMoral)
             Assert.Equal(New Date(2022, 2, 2), changed.FechaAlta)
+            Assert.Equal("0100", changed("ObjetoSocial"))
 
             ' The same originals no longer match the stored row: nothing is written.
             row.Nombre = "Otra vez"
@@ -72,6 +74,7 @@ Public Class SaveTests
             stored.sEmNombre = "Empresa Renombrada SA"
             stored.dtFecha = New Date(2021, 7, 1)
             stored.bTimbrar = True
+            stored.sCFDI_Msj = "0100"
             Assert.Equal(1, CallWithRow(adapter, "Update", stored))
 
             table = New iMoneyDataSet.tStrucFactDataTable()
@@ -80,6 +83,7 @@ Public Class SaveTests
             Assert.Equal("Empresa Renombrada SA", stored.sEmNombre)
             Assert.Equal(New Date(2021, 7, 1), stored.dtFecha)
             Assert.True(stored.bTimbrar)
+            Assert.Equal("0100", stored.sCFDI_Msj)
             Assert.Equal("EEJ010101AB1", stored.sEmRFC)
         End Using
     End Sub
